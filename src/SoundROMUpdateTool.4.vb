@@ -388,31 +388,31 @@ Partial Public Class SoundROMUpdateTool
     ''' The number passed to Browse_Soundrom is the slot index 0 to 6 used by all the per-slot
     ''' arrays.
     ''' </summary>
-    Private Sub Button_search_path_demo0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_search_path_demo0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button0_SearchPath.Click
         Call Browse_Soundrom(0)
     End Sub
 
-    Private Sub Button_search_path_demo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_search_path_demo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1_SearchPath.Click
         Call Browse_Soundrom(1)
     End Sub
 
-    Private Sub Button_search_path_demo2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_search_path_demo2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2_SearchPath.Click
         Call Browse_Soundrom(2)
     End Sub
 
-    Private Sub Button_search_path_demo3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_search_path_demo3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3_SearchPath.Click
         Call Browse_Soundrom(3)
     End Sub
 
-    Private Sub Button_search_path_demo4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_search_path_demo4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4_SearchPath.Click
         Call Browse_Soundrom(4)
     End Sub
 
-    Private Sub Button_search_path_demo5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_search_path_demo5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5_SearchPath.Click
         Call Browse_Soundrom(5)
     End Sub
 
-    Private Sub Button_search_path_demo6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_search_path_demo6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6_SearchPath.Click
         Call Browse_Soundrom(6)
     End Sub
 

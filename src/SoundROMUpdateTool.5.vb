@@ -31,8 +31,8 @@ Partial Public Class SoundROMUpdateTool
             NumOfPhraseInfo = SoundROMInfo.Item4
             ArrTextBox_TimeStamp(demo_number).Text = TimeStampInfo
             ArrTextBox_SoundROMSize(demo_number).Text = Format(Val(SoundROMSizeInfo), "#,###")
-            ArrTextBox_Sentences(demo_number).Text = NumOfPhraseInfo
-            ArrTextBox_Phrases(demo_number).Text = NumOfSentenceInfo
+            ArrTextBox_Sentences(demo_number).Text = NumOfSentenceInfo
+            ArrTextBox_Phrases(demo_number).Text = NumOfPhraseInfo
             ' Without the PlayList file the slot's playlist.txt is left as it is and only the ROM
             ' info is shown.
             If System.IO.File.Exists(customplaylist) Then
@@ -78,37 +78,37 @@ Partial Public Class SoundROMUpdateTool
 
     End Sub
 
-    Private Sub ComboBox_path_demo0_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox_path_demo0_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox0_path.SelectedIndexChanged
         Set_playlist_to_Preset(0)
 
     End Sub
-    Private Sub ComboBox_path_demo1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox_path_demo1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1_path.SelectedIndexChanged
         Set_playlist_to_Preset(1)
 
     End Sub
 
-    Private Sub ComboBox_path_demo2_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox_path_demo2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2_path.SelectedIndexChanged
         Set_playlist_to_Preset(2)
 
     End Sub
 
-    Private Sub ComboBox_path_demo3_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox_path_demo3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3_path.SelectedIndexChanged
         Set_playlist_to_Preset(3)
 
     End Sub
 
-    Private Sub ComboBox_path_demo4_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox_path_demo4_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox4_path.SelectedIndexChanged
         Set_playlist_to_Preset(4)
 
     End Sub
 
 
-    Private Sub ComboBox_path_demo5_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox_path_demo5_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox5_path.SelectedIndexChanged
         Set_playlist_to_Preset(5)
 
     End Sub
 
-    Private Sub ComboBox_path_demo6_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub ComboBox_path_demo6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox6_path.SelectedIndexChanged
         Set_playlist_to_Preset(6)
 
     End Sub
@@ -204,33 +204,33 @@ Partial Public Class SoundROMUpdateTool
     End Sub
 
     '--------------------------------------------------------------------------------
-    Private Sub Button_Save0_Path_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Save0_Path_Click(sender As Object, e As EventArgs) Handles Button0_SavePath.Click
         ' The config is rewritten before the playlist files; an exception there skips
         ' Save_Playlist.
         Write_SoundROMPath(0)
         Save_Playlist(0)
     End Sub
-    Private Sub Button_Save1_Path_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Save1_Path_Click(sender As Object, e As EventArgs) Handles Button1_SavePath.Click
         Write_SoundROMPath(1)
         Save_Playlist(1)
     End Sub
-    Private Sub Button_Save2_Path_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Save2_Path_Click(sender As Object, e As EventArgs) Handles Button2_SavePath.Click
         Write_SoundROMPath(2)
         Save_Playlist(2)
     End Sub
-    Private Sub Button_Save3_Path_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Save3_Path_Click(sender As Object, e As EventArgs) Handles Button3_SavePath.Click
         Write_SoundROMPath(3)
         Save_Playlist(3)
     End Sub
-    Private Sub Button_Save4_Path_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Save4_Path_Click(sender As Object, e As EventArgs) Handles Button4_SavePath.Click
         Write_SoundROMPath(4)
         Save_Playlist(4)
     End Sub
-    Private Sub Button_Save5_Path_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Save5_Path_Click(sender As Object, e As EventArgs) Handles Button5_SavePath.Click
         Write_SoundROMPath(5)
         Save_Playlist(5)
     End Sub
-    Private Sub Button_Save6_Path_Click(sender As Object, e As EventArgs)
+    Private Sub Button_Save6_Path_Click(sender As Object, e As EventArgs) Handles Button6_SavePath.Click
         Write_SoundROMPath(6)
         Save_Playlist(6)
     End Sub
@@ -335,8 +335,8 @@ Partial Public Class SoundROMUpdateTool
     ''' <summary>
     ''' Reads a trailer from the end of the image: Unix seconds in the last 4 bytes, then 32-bit
     ''' integers at -8 (size), -16 (sound objects), -24 (sentences) and -32 (phrases), in the
-    ''' machine byte order. Item2 is the file length, not the size field; callers read items by
-    ''' position.
+    ''' machine byte order. Callers read items by position: Item2 is the file length, not the size
+    ''' field, Item3 the sentences and Item4 the phrases.
     ''' </summary>
     Function Get_ROMinfo(ByVal SoundROMPath As String) As Tuple(Of String, Long, Integer, Integer, Integer, Integer)
 
@@ -358,7 +358,7 @@ Partial Public Class SoundROMUpdateTool
         Dim NumOfPhraseInfo = BitConverter.ToInt32(bs, bs.Length - 32)
         Dim NumOfSoundObjectInfo = BitConverter.ToInt32(bs, bs.Length - 16)
         fs.Close()
-        Return Tuple.Create(TimeStampInfo, FileSize, SoundROMSizeInfo, NumOfSentenceInfo, NumOfPhraseInfo, NumOfSoundObjectInfo)
+        Return Tuple.Create(TimeStampInfo, FileSize, NumOfSentenceInfo, NumOfPhraseInfo, SoundROMSizeInfo, NumOfSoundObjectInfo)
     End Function
 
     '----- Set volume ------
@@ -395,11 +395,11 @@ Partial Public Class SoundROMUpdateTool
     ''' <summary>
     ''' Each button passes its slot's Project_Address together with the slot number.
     ''' </summary>
-    Private Sub WriteROM0_Click(sender As Object, e As EventArgs)
+    Private Sub WriteROM0_Click(sender As Object, e As EventArgs) Handles Button0_WriteROM.Click
         WriteROM(Project_Address(0), 0)
     End Sub
 
-    Private Sub WriteROM1_Click(sender As Object, e As EventArgs)
+    Private Sub WriteROM1_Click(sender As Object, e As EventArgs) Handles Button1_WriteROM.Click
         WriteROM(Project_Address(1), 1)
 
     End Sub

@@ -9,19 +9,19 @@ Partial Public Class SoundROMUpdateTool
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub WriteROM2_Click(sender As Object, e As EventArgs)
+    Private Sub WriteROM2_Click(sender As Object, e As EventArgs) Handles Button2_WriteROM.Click
         WriteROM(Project_Address(2), 2)
     End Sub
-    Private Sub WriteROM3_Click(sender As Object, e As EventArgs)
+    Private Sub WriteROM3_Click(sender As Object, e As EventArgs) Handles Button3_WriteROM.Click
         WriteROM(Project_Address(3), 3)
     End Sub
-    Private Sub WriteROM4_Click(sender As Object, e As EventArgs)
+    Private Sub WriteROM4_Click(sender As Object, e As EventArgs) Handles Button4_WriteROM.Click
         WriteROM(Project_Address(4), 4)
     End Sub
-    Private Sub WriteROM5_Click(sender As Object, e As EventArgs)
+    Private Sub WriteROM5_Click(sender As Object, e As EventArgs) Handles Button5_WriteROM.Click
         WriteROM(Project_Address(5), 5)
     End Sub
-    Private Sub WriteROM6_Click(sender As Object, e As EventArgs)
+    Private Sub WriteROM6_Click(sender As Object, e As EventArgs) Handles Button6_WriteROM.Click
         WriteROM(Project_Address(6), 6)
     End Sub
     ''' <summary>
@@ -112,25 +112,25 @@ Partial Public Class SoundROMUpdateTool
         End If
     End Sub
 
-    Private Sub Button_set_playlist_demo0_Click(sender As Object, e As EventArgs)
+    Private Sub Button_set_playlist_demo0_Click(sender As Object, e As EventArgs) Handles Button0_SetPlaylist.Click
         GoTo_Set_Playlist(0)
     End Sub
-    Private Sub Button_set_playlist_demo1_Click(sender As Object, e As EventArgs)
+    Private Sub Button_set_playlist_demo1_Click(sender As Object, e As EventArgs) Handles Button1_SetPlaylist.Click
         GoTo_Set_Playlist(1)
     End Sub
-    Private Sub Button_set_playlist_demo2_Click(sender As Object, e As EventArgs)
+    Private Sub Button_set_playlist_demo2_Click(sender As Object, e As EventArgs) Handles Button2_SetPlaylist.Click
         GoTo_Set_Playlist(2)
     End Sub
-    Private Sub Button_set_playlist_demo3_Click(sender As Object, e As EventArgs)
+    Private Sub Button_set_playlist_demo3_Click(sender As Object, e As EventArgs) Handles Button3_SetPlaylist.Click
         GoTo_Set_Playlist(3)
     End Sub
-    Private Sub Button_set_playlist_demo4_Click(sender As Object, e As EventArgs)
+    Private Sub Button_set_playlist_demo4_Click(sender As Object, e As EventArgs) Handles Button4_SetPlaylist.Click
         GoTo_Set_Playlist(4)
     End Sub
-    Private Sub Button_set_playlist_demo5_Click(sender As Object, e As EventArgs)
+    Private Sub Button_set_playlist_demo5_Click(sender As Object, e As EventArgs) Handles Button5_SetPlaylist.Click
         GoTo_Set_Playlist(5)
     End Sub
-    Private Sub Button_set_playlist_demo6_Click(sender As Object, e As EventArgs)
+    Private Sub Button_set_playlist_demo6_Click(sender As Object, e As EventArgs) Handles Button6_SetPlaylist.Click
         GoTo_Set_Playlist(6)
     End Sub
     ''' <summary>
@@ -156,25 +156,25 @@ Partial Public Class SoundROMUpdateTool
         End If
     End Sub
 
-    Private Sub Setting0_Click(sender As Object, e As EventArgs)
+    Private Sub Setting0_Click(sender As Object, e As EventArgs) Handles Button0_Setting.Click
         GoTo_Setting(0)
     End Sub
-    Private Sub Setting1_Click(sender As Object, e As EventArgs)
+    Private Sub Setting1_Click(sender As Object, e As EventArgs) Handles Button1_Setting.Click
         GoTo_Setting(1)
     End Sub
-    Private Sub Setting2_Click(sender As Object, e As EventArgs)
+    Private Sub Setting2_Click(sender As Object, e As EventArgs) Handles Button2_Setting.Click
         GoTo_Setting(2)
     End Sub
-    Private Sub Setting3_Click(sender As Object, e As EventArgs)
+    Private Sub Setting3_Click(sender As Object, e As EventArgs) Handles Button3_Setting.Click
         GoTo_Setting(3)
     End Sub
-    Private Sub Setting4_Click(sender As Object, e As EventArgs)
+    Private Sub Setting4_Click(sender As Object, e As EventArgs) Handles Button4_Setting.Click
         GoTo_Setting(4)
     End Sub
-    Private Sub Setting5_Click(sender As Object, e As EventArgs)
+    Private Sub Setting5_Click(sender As Object, e As EventArgs) Handles Button5_Setting.Click
         GoTo_Setting(5)
     End Sub
-    Private Sub Setting6_Click(sender As Object, e As EventArgs)
+    Private Sub Setting6_Click(sender As Object, e As EventArgs) Handles Button6_Setting.Click
         GoTo_Setting(6)
     End Sub
 
@@ -255,11 +255,11 @@ Partial Public Class SoundROMUpdateTool
         End If
     End Sub
 
-    Private Sub Cancel_path_Click(sender As Object, e As EventArgs)
+    Private Sub Cancel_path_Click(sender As Object, e As EventArgs) Handles Cancel_path.Click
         Me.Close()
     End Sub
 
-    Private Sub BacktoDefault_Click_1(sender As Object, e As EventArgs)
+    Private Sub BacktoDefault_Click_1(sender As Object, e As EventArgs) Handles BacktoDefault.Click
         Dim Result As DialogResult
         Result = MessageBox.Show("Back to default seeting, OK to delete existing setting?", "Check", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
         ' The read-back files are deleted before the answer is checked, so they go on Yes, No and
@@ -285,13 +285,13 @@ Partial Public Class SoundROMUpdateTool
         End If
     End Sub
 
-    Private Sub ReadOut0_Click(sender As Object, e As EventArgs)
+    Private Sub ReadOut0_Click(sender As Object, e As EventArgs) Handles ReadOut0.Click
         Set_ReadOut(0, TextBox0_SoundROMSize.Text, ComboBox0_path.Text)
     End Sub
-    Private Sub ReadOut1_Click(sender As Object, e As EventArgs)
+    Private Sub ReadOut1_Click(sender As Object, e As EventArgs) Handles ReadOut1.Click
         Set_ReadOut(1, TextBox1_SoundROMSize.Text, ComboBox1_path.Text)
     End Sub
-    Private Sub ReadOut2_Click(sender As Object, e As EventArgs)
+    Private Sub ReadOut2_Click(sender As Object, e As EventArgs) Handles ReadOut2.Click
         Set_ReadOut(2, TextBox2_SoundROMSize.Text, ComboBox2_path.Text)
     End Sub
 
