@@ -245,6 +245,7 @@ Partial Public Class SoundROMUpdateTool
                 configROM = TextLine.Substring(26)
             End If
         Next
+        objStreamWriter5.Close()
         If ChosenROM = configROM Then
 
             Additional_SoundROM_Update.ExistSoundROM_Path = ChosenROM
