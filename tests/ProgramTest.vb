@@ -122,16 +122,23 @@ Public MustInherit Class ProgramTest
     ''' <summary>
     ''' Runs the action and answers each modal dialog that it opens as a user would: types the
     ''' next of typed into the dialog's edit box, if any, and clicks the next of buttons, so that
-    ''' no test waits on a dialog. Returns the texts each dialog showed.
+    ''' no test waits on a dialog; a dialog past those buttons is closed. Returns the texts each
+    ''' dialog showed.
     ''' </summary>
     Protected Function Answering(action As Action, buttons As String(), Optional typed As String() = Nothing) As List(Of String)
         Dim said As New List(Of String)
+        Dim answered As New List(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
-                If dialog Is Nothing OrElse said.Count >= buttons.Length Then Return
+                If dialog Is Nothing OrElse answered.Contains(dialog) Then Return
+                answered.Add(dialog)
                 said.Add(Texts(dialog))
+                If said.Count > buttons.Length Then
+                    dialog.Close()
+                    Return
+                End If
                 Dim controls = All(dialog)
                 If typed IsNot Nothing AndAlso typed(said.Count - 1) IsNot Nothing Then
                     controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = typed(said.Count - 1)
