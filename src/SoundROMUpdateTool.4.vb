@@ -342,7 +342,7 @@ Partial Public Class SoundROMUpdateTool
                 ArrTextBox_playlist_CH1(n).Text = "-----"
                 ArrComboBox_Vol_CH0(n).Text = "-----"
                 ArrComboBox_Vol_CH1(n).Text = "-----"
-            ElseIf File.Exists(PresetDemoFolder(n) & "\" & PresetSoundRomName(n) & ".txt") Then
+            ElseIf ArrComboBox_path(n).Text = PresetSoundRomName(n) And File.Exists(PresetDemoFolder(n) & "\" & PresetSoundRomName(n) & ".txt") Then
                 ' Every .txt file in the preset folder and its subfolders is read, and later files
                 ' overwrite values from earlier ones. This branch sets only the volumes and leaves
                 ' the playlist boxes unchanged.
