@@ -294,7 +294,7 @@ Partial Public Class SoundROMUpdateTool
             ElseIf System.IO.File.Exists(CustomFolderPath(demo_number) & "\" & "playlist.txt") Then
                 If System.IO.File.Exists(CustomFolderPath(demo_number) & "\" & "playlist.txt") Then
                     Dim sw As New StreamWriter(CustomFolderPath(demo_number) & "\" & "playlist1.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
-                    Dim file1 As String() = System.IO.File.ReadAllLines(CustomFolderPath(demo_number) & "\" & "playlist.txt")
+                    Dim file1 As String() = System.IO.File.ReadAllLines(CustomFolderPath(demo_number) & "\" & "playlist.txt", System.Text.Encoding.GetEncoding("shift_jis"))
                     Dim s2 As String
                     For Each s2 In file1
                         If s2.IndexOf("DIPSW_LANG,") >= 0 Then

@@ -63,9 +63,8 @@ Partial Public Class SoundROMUpdateTool
                         ' contributes no lines.
                         If (File.Exists(PresetDemoFolder(i) + "\" + PresetSoundRomName(i) + ".txt")) Then
                             Dim objStreamWriter3 As StreamWriter = New StreamWriter(finalplaylist, True, System.Text.Encoding.GetEncoding("shift_jis"))
-                            ' The source is read with the default encoding but written out as
-                            ' shift_jis.
-                            For Each TextLine As String In System.IO.File.ReadAllLines(PresetDemoFolder(i) + "\" + PresetSoundRomName(i) + ".txt")
+                            ' The source is read and written out in the shift_jis it is kept in.
+                            For Each TextLine As String In System.IO.File.ReadAllLines(PresetDemoFolder(i) + "\" + PresetSoundRomName(i) + ".txt", System.Text.Encoding.GetEncoding("shift_jis"))
 
                                 objStreamWriter3.WriteLine(TextLine)
                             Next
@@ -75,7 +74,7 @@ Partial Public Class SoundROMUpdateTool
                     Else
                         If File.Exists(CustomFolderPath(i) + "\playlist.txt") Then
                             Dim objStreamWriter3 As StreamWriter = New StreamWriter(finalplaylist, True, System.Text.Encoding.GetEncoding("shift_jis"))
-                            For Each TextLine As String In System.IO.File.ReadAllLines(CustomFolderPath(i) + "\playlist.txt")
+                            For Each TextLine As String In System.IO.File.ReadAllLines(CustomFolderPath(i) + "\playlist.txt", System.Text.Encoding.GetEncoding("shift_jis"))
 
                                 objStreamWriter3.WriteLine(TextLine)
                             Next

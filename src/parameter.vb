@@ -250,11 +250,12 @@ Public Class parameter
     Private Sub Save_Vol_Click(sender As Object, e As EventArgs) Handles Button_SaveSetting.Click
         If File.Exists(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt") Then
             Dim playlistW As StreamWriter
-            ' The new content is written to playlist1.txt in Shift_JIS first, and then it replaces
+            Dim lines As String()
+            lines = File.ReadAllLines(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt", System.Text.Encoding.GetEncoding("shift_jis"))
+            ' The file is read, in the Shift_JIS it is kept in, before playlist1.txt is opened. The
+            ' new content is written to playlist1.txt in Shift_JIS first, and then it replaces
             ' the original.
             playlistW = New StreamWriter(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist1.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
-            Dim lines As String()
-            lines = File.ReadAllLines(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt")
             For Each line As String In lines
                 If line.IndexOf("STOP_TYPE_CH0,") >= 0 Then
                     playlistW.WriteLine("STOP_TYPE_CH0," + mode_description2value(Combobox_SelectStopMode_CH0.Text))

@@ -47,13 +47,19 @@ Public MustInherit Class ProgramTest
     End Property
 
     ''' <summary>
-    ''' A playlist file as the ROM tool writes it beside an image, and as the program keeps it.
+    ''' A playlist file as the ROM tool writes it beside an image, and as the program keeps it,
+    ''' with a line in Japanese.
     ''' </summary>
     Protected Shared ReadOnly PlaylistLines As String() = {
         "DIPSW_LANG,9", "ROM_ADRS,0x00900000", "PLAY_LIST_CH0,1,2,3", "PLAY_LIST_CH1,4,5",
         "VOLUME_CH0,0x7F", "VOLUME_CH1,0x67", "STOP_TYPE_CH0,0", "STOP_TYPE_CH1,1",
         "PAUSE_TYPE_CH0,0", "PAUSE_TYPE_CH1,1", "MUTE_TYPE_CH0,1", "MUTE_TYPE_CH1,0",
-        "REPEAT_CH0,0xFE", "REPEAT_CH1,3", "SPEED,90"}
+        "REPEAT_CH0,0xFE", "REPEAT_CH1,3", "SPEED,90", "COMMENT,デモ音声"}
+
+    ''' <summary>
+    ''' The encoding of the files that the program writes under tools\.
+    ''' </summary>
+    Protected Shared ReadOnly ShiftJis As Text.Encoding = Text.Encoding.GetEncoding("shift_jis")
 
     ''' <summary>
     ''' A file or folder under Folder, named with the program's backslashes.
@@ -97,7 +103,7 @@ Public MustInherit Class ProgramTest
     ''' </summary>
     Protected Function CustomSlot(n As Integer) As String
         Dim image = ImageWithPlaylist(n)
-        File.WriteAllLines(InFolder("tools\Custom\Demo" & n & "\playlist.txt"), PlaylistLines)
+        File.WriteAllLines(InFolder("tools\Custom\Demo" & n & "\playlist.txt"), PlaylistLines, ShiftJis)
         SaveInConfig(n, image)
         Return image
     End Function
@@ -107,7 +113,7 @@ Public MustInherit Class ProgramTest
     ''' </summary>
     Protected Function PresetSlot(n As Integer, name As String) As String
         Directory.CreateDirectory(InFolder("tools\Preset\PreDemo" & n))
-        File.WriteAllLines(InFolder("tools\Preset\PreDemo" & n & "\" & name & ".txt"), PlaylistLines.Select(Function(l) l.Replace("0x67", "0x13")))
+        File.WriteAllLines(InFolder("tools\Preset\PreDemo" & n & "\" & name & ".txt"), PlaylistLines.Select(Function(l) l.Replace("0x67", "0x13")), ShiftJis)
         Return MakeImage("tools\Preset\PreDemo" & n & "\" & name & ".bin", 2048, 1600000000, 5, 6)
     End Function
 

@@ -14,7 +14,7 @@ Public Class SaveTest
         Main.Button0_SavePath.PerformClick()
 
         Assert.Contains("Demo0: Address=0x00000000=" & image, File.ReadAllLines(InFolder("tools\config.ini")))
-        Dim playlist = File.ReadAllLines(InFolder("tools\Custom\Demo0\playlist.txt"))
+        Dim playlist = File.ReadAllLines(InFolder("tools\Custom\Demo0\playlist.txt"), ShiftJis)
         Assert.Equal({"DIPSW_LANG,0", "ROM_ADRS,0x00000000", "PLAY_LIST_CH0,1,2,3", "PLAY_LIST_CH1,4,5", "VOLUME_CH0,0x79", "VOLUME_CH1,0x67"}, playlist.Take(6))
         Assert.Equal(PlaylistLines.Skip(6), playlist.Skip(6))
         Dim info = File.ReadAllLines(InFolder("tools\Custom\Demo0\SoundROM_Info.txt"))
@@ -31,7 +31,7 @@ Public Class SaveTest
         Main.Button3_SavePath.PerformClick()
 
         Assert.Contains("Demo3: Address=0x00300000=Preset3", File.ReadAllLines(InFolder("tools\config.ini")))
-        Dim playlist = File.ReadAllLines(InFolder("tools\Preset\PreDemo3\Preset3.txt"))
+        Dim playlist = File.ReadAllLines(InFolder("tools\Preset\PreDemo3\Preset3.txt"), ShiftJis)
         Assert.Equal({"DIPSW_LANG,3", "ROM_ADRS,0x00300000", "PLAY_LIST_CH0,1,2,3", "PLAY_LIST_CH1,4,5", "VOLUME_CH0,0x7D", "VOLUME_CH1,0x13"}, playlist.Take(6))
     End Sub
 End Class

@@ -15,7 +15,7 @@ Public Class SearchTest
         Assert.Equal("4,096", Main.TextBox0_SoundROMSize.Text)
         Assert.Equal("12", Main.TextBox0_Sentences.Text)
         Assert.Equal("34", Main.TextBox0_Phrases.Text)
-        Assert.Equal(PlaylistLines, File.ReadAllLines(InFolder("tools\Custom\Demo0\playlist.txt")))
+        Assert.Equal(PlaylistLines, File.ReadAllLines(InFolder("tools\Custom\Demo0\playlist.txt"), ShiftJis))
         Assert.Equal("1,2,3", Main.TextBox0_Playlist_CH0.Text)
         Assert.Equal("-12.0db", Main.Combobox0_SelectVol_CH1.Text)
     End Sub

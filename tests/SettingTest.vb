@@ -21,7 +21,7 @@ Public Class SettingTest
         window.Button_SaveSetting.PerformClick()
 
         Dim expected = PlaylistLines.Select(Function(l) l.Replace("STOP_TYPE_CH0,0", "STOP_TYPE_CH0,1").Replace("MUTE_TYPE_CH0,1", "MUTE_TYPE_CH0,0").Replace("REPEAT_CH1,3", "REPEAT_CH1,0xFF").Replace("SPEED,90", "SPEED,125"))
-        Assert.Equal(expected, File.ReadAllLines(InFolder("tools\Custom\Demo5\playlist.txt")))
+        Assert.Equal(expected, File.ReadAllLines(InFolder("tools\Custom\Demo5\playlist.txt"), ShiftJis))
     End Sub
 
     <Fact>
@@ -33,7 +33,7 @@ Public Class SettingTest
         Windows.parameter.Combobox_SelectSpeed_CH0.SelectedItem = "125%(Fast)"
         Windows.parameter.Cancel_volume.PerformClick()
 
-        Assert.Equal(PlaylistLines, File.ReadAllLines(InFolder("tools\Custom\Demo5\playlist.txt")))
+        Assert.Equal(PlaylistLines, File.ReadAllLines(InFolder("tools\Custom\Demo5\playlist.txt"), ShiftJis))
     End Sub
 
     <Fact>

@@ -21,11 +21,11 @@ Public Class WriteTest
 
         Write(Main.Button1_WriteROM, &H100000, image)
 
-        Dim final = File.ReadAllLines(InFolder("tools\finalplaylist\PlayList_C31D50.txt"))
-        Assert.Equal(PlaylistLines.Concat(File.ReadAllLines(InFolder("tools\Preset\PreDemo2\Preset2.txt"))), final)
+        Dim final = File.ReadAllLines(InFolder("tools\finalplaylist\PlayList_C31D50.txt"), ShiftJis)
+        Assert.Equal(PlaylistLines.Concat(File.ReadAllLines(InFolder("tools\Preset\PreDemo2\Preset2.txt"), ShiftJis)), final)
         Assert.Equal(File.ReadAllBytes(image), File.ReadAllBytes(Flash).Skip(&H100000).Take(4096))
         WaitFor(Function() File.Exists(InFolder("board\PlayList_C31D50.txt")))
-        Assert.Equal(final, File.ReadAllLines(InFolder("board\PlayList_C31D50.txt")))
+        Assert.Equal(final, File.ReadAllLines(InFolder("board\PlayList_C31D50.txt"), ShiftJis))
     End Sub
 
     <Fact>
