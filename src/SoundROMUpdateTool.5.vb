@@ -21,9 +21,9 @@ Partial Public Class SoundROMUpdateTool
             ROM_Path(demo_number) = ofd.FileName
 
             ArrComboBox_path(demo_number).Text = ROM_Path(demo_number)
-            ' Replace changes every occurrence in the whole path, folder names included:
-            ' C:\a\ROMImage\x.bin becomes C:\a\PlayList\x.txt.
-            Dim customplaylist = ROM_Path(demo_number).Replace("ROMImage", "PlayList").Replace("bin", "txt")
+            ' ROMImage becomes PlayList and the extension becomes .txt:
+            ' C:\bin\ROMImage\x.bin becomes C:\bin\PlayList\x.txt.
+            Dim customplaylist = Path.ChangeExtension(ROM_Path(demo_number).Replace("ROMImage", "PlayList"), "txt")
             SoundROMInfo = Get_ROMinfo(ROM_Path(demo_number))
             TimeStampInfo = SoundROMInfo.Item1
             SoundROMSizeInfo = SoundROMInfo.Item2

@@ -221,9 +221,10 @@ Partial Public Class SoundROMUpdateTool
             MessageBox.Show("No " + ProjectName(demo_number) + " SoundROM.Error Code:E5001", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
-        ' The playlist path is derived from the image path by replacing every occurrence. For
-        ' example, "D:\ROMImage\demo.bin" becomes "D:\PlayList\demo.txt".
-        If File.Exists(ad_address.Replace("ROMImage", "PlayList").Replace("bin", "txt")) <> True Then
+        ' The playlist path is derived from the image path: ROMImage becomes PlayList and the
+        ' extension becomes .txt. For example, "D:\bin\ROMImage\demo.bin" becomes
+        ' "D:\bin\PlayList\demo.txt".
+        If File.Exists(Path.ChangeExtension(ad_address.Replace("ROMImage", "PlayList"), "txt")) <> True Then
             MessageBox.Show("No " + ProjectName(demo_number) + " Playlist.Error Code:E5002", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If

@@ -89,12 +89,13 @@ Public MustInherit Class ProgramTest
     End Function
 
     ''' <summary>
-    ''' An image in ROMImage with its PlayList file beside, as the ROM tool leaves them.
+    ''' An image in ROMImage with its PlayList file beside, as the ROM tool leaves them in its
+    ''' output folder bin.
     ''' </summary>
     Protected Function ImageWithPlaylist(n As Integer) As String
-        Directory.CreateDirectory(InFolder("PlayList"))
-        File.WriteAllLines(InFolder("PlayList\demo" & n & ".txt"), PlaylistLines)
-        Return MakeImage("ROMImage\demo" & n & ".bin", 4096, 1700000000, 12, 34)
+        Directory.CreateDirectory(InFolder("bin\PlayList"))
+        File.WriteAllLines(InFolder("bin\PlayList\demo" & n & ".txt"), PlaylistLines)
+        Return MakeImage("bin\ROMImage\demo" & n & ".bin", 4096, 1700000000, 12, 34)
     End Function
 
     ''' <summary>
