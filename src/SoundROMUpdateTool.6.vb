@@ -229,8 +229,8 @@ Partial Public Class SoundROMUpdateTool
             Exit Sub
         End If
 
-        ' These fields are filled before the save check. ExistSoundROM_Path is set only when the
-        ' selection matches the saved entry.
+        ' These fields are filled before the save check. ExistSoundROM_Path is set, and the window
+        ' shown, only when the selection matches the saved entry.
         Additional_SoundROM_Update.SoundROM_Demo.Text = ProjectNameUpdate(demo_number)
         Additional_SoundROM_Update.demo_number_add = demo_number
 
@@ -249,6 +249,7 @@ Partial Public Class SoundROMUpdateTool
         If ChosenROM = configROM Then
 
             Additional_SoundROM_Update.ExistSoundROM_Path = ChosenROM
+            Additional_SoundROM_Update.Show()
 
         Else
 

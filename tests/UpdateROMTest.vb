@@ -9,9 +9,10 @@ Public Class UpdateROMTest
         Dim image = CustomSlot(6)
         Main.Show()
 
-        Main.GoTo_UpdateROM(6)
+        Assert.Empty(Answering(Sub() Main.GoTo_UpdateROM(6), {}))
 
         Dim window = Windows.Additional_SoundROM_Update
+        Assert.True(window.Visible)
         Assert.Equal({"Demo6_Update", "6", image}, {window.SoundROM_Demo.Text, window.demo_number_add, window.ExistSoundROM_Path})
         ' Handing over leaves the config's temporary file free for the next Save.
         Main.Button6_SavePath.PerformClick()
@@ -36,5 +37,6 @@ Public Class UpdateROMTest
         Assert.Contains("E5002", said(1))
         Assert.Contains("Please save before writing", said(2))
         Assert.Null(Windows.Additional_SoundROM_Update.ExistSoundROM_Path)
+        Assert.False(Windows.Additional_SoundROM_Update.Visible)
     End Sub
 End Class
