@@ -264,13 +264,12 @@ Partial Public Class SoundROMUpdateTool
     Private Sub BacktoDefault_Click_1(sender As Object, e As EventArgs) Handles BacktoDefault.Click
         Dim Result As DialogResult
         Result = MessageBox.Show("Back to default seeting, OK to delete existing setting?", "Check", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
-        ' The read-back files are deleted before the answer is checked, so they go on Yes, No and
-        ' Cancel alike. GetFiles throws if the ReadOut folder does not exist.
-        For Each fPaths As String In Directory.GetFiles(".\ReadOut\")
-            File.Delete(fPaths)
-        Next
-
         If (Result = DialogResult.Yes) Then
+            ' Only Yes deletes the read-back files; No and Cancel keep them. GetFiles throws if the
+            ' ReadOut folder does not exist.
+            For Each fPaths As String In Directory.GetFiles(".\ReadOut\")
+                File.Delete(fPaths)
+            Next
 
             ' The tools folder is removed completely and then copied back from tools_init. Only a
             ' restart picks up the restored scripts.

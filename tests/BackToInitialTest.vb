@@ -20,7 +20,7 @@ Public Class BackToInitialTest
     End Sub
 
     <Fact>
-    Public Sub NoDeletesReadOutFilesOnly()
+    Public Sub NoKeepsTheReadOutFilesAndTools()
         CustomSlot(1)
         File.WriteAllText(InFolder("ReadOut\SoundROM1.bin"), "read")
         Main.Show()
@@ -28,7 +28,7 @@ Public Class BackToInitialTest
         Dim said = Answering(Sub() Main.BacktoDefault.PerformClick(), {"No"})
 
         Assert.Single(said)
-        Assert.Empty(Directory.GetFiles(InFolder("ReadOut")))
+        Assert.True(File.Exists(InFolder("ReadOut\SoundROM1.bin")))
         Assert.True(File.Exists(InFolder("tools\Custom\Demo1\playlist.txt")))
     End Sub
 
