@@ -237,14 +237,14 @@ Partial Public Class SoundROMUpdateTool
 
     '--------------------------------------------------------------------------------
     Sub Write_SoundROMPath(ByVal demo_number As String)
-        ' Every config line containing ProjectName anywhere is replaced by Project_Description
-        ' followed by the path, so the name must not appear in unrelated lines. tempfile must
+        ' The config line starting with ProjectName is replaced by Project_Description followed
+        ' by the path; a path that names the slot in another line leaves that line. tempfile must
         ' differ from configfile, since it is opened for writing before configfile is read.
         Dim sw As New StreamWriter(tempfile, False, System.Text.Encoding.GetEncoding("shift_jis"))
         Dim file1 As String() = System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
         Dim s As String
         For Each s In file1
-            If s.IndexOf(ProjectName(demo_number)) >= 0 Then
+            If s.IndexOf(ProjectName(demo_number)) = 0 Then
                 sw.WriteLine(Project_Description(demo_number) & ArrComboBox_path(demo_number).Text)
             Else
                 sw.WriteLine(s)

@@ -35,10 +35,10 @@ Partial Public Class SoundROMUpdateTool
         Dim text As String = ""
         Dim configROM As String = ""
         ad_address = ArrComboBox_path(demo_number).Text
-        ' The last config line containing "Demo" plus the slot number wins. The saved path is
+        ' The last config line starting with "Demo" plus the slot number wins. The saved path is
         ' taken from character 26 onward, so a matching line shorter than 26 characters throws.
         For Each TextLine As String In System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
-            If (TextLine.IndexOf("Demo" + demo_number) >= 0) Then
+            If (TextLine.IndexOf("Demo" + demo_number) = 0) Then
 
                 configROM = TextLine.Substring(26)
 
@@ -241,7 +241,7 @@ Partial Public Class SoundROMUpdateTool
         Dim objStreamWriter5 As StreamWriter = New StreamWriter(tempfile, False, System.Text.Encoding.GetEncoding("shift_jis"))
 
         For Each TextLine As String In System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
-            If (TextLine.IndexOf("Demo" + demo_number) >= 0) Then
+            If (TextLine.IndexOf("Demo" + demo_number) = 0) Then
                 configROM = TextLine.Substring(26)
             End If
         Next
@@ -321,7 +321,7 @@ Partial Public Class SoundROMUpdateTool
         ad_address = ArrComboBox_path(demo_number).Text
 
         For Each TextLine As String In System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
-            If (TextLine.IndexOf("Demo" + demo_number) >= 0) Then
+            If (TextLine.IndexOf("Demo" + demo_number) = 0) Then
                 configROM = TextLine.Substring(26)
             End If
         Next

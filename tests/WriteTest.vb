@@ -17,9 +17,11 @@ Public Class WriteTest
         Dim image = CustomSlot(1)
         PresetSlot(2, "Preset2")
         SaveInConfig(2, "Preset2")
+        ' A saved path that names another slot does not stand for that slot.
+        SaveInConfig(3, InFolder("Demo1\old.bin"))
         Main.Show()
 
-        Write(Main.Button1_WriteROM, &H100000, image)
+        Assert.Empty(Answering(Sub() Write(Main.Button1_WriteROM, &H100000, image), {}))
 
         Dim final = File.ReadAllLines(InFolder("tools\finalplaylist\PlayList_C31D50.txt"), ShiftJis)
         Assert.Equal(PlaylistLines.Concat(File.ReadAllLines(InFolder("tools\Preset\PreDemo2\Preset2.txt"), ShiftJis)), final)
