@@ -260,8 +260,8 @@ Partial Public Class SoundROMUpdateTool
     '------- Save playlists file --------------------------------------------------------------------
     Sub Save_Playlist(ByVal demo_number As String)
         '-- open custom folder.
-        If (ArrComboBox_path(demo_number).Text <> "-----") Then
-            ' Only "-----" skips saving; an empty path falls through to the custom branch. A
+        If (ArrComboBox_path(demo_number).Text <> "-----") And (ArrComboBox_path(demo_number).Text <> "") Then
+            ' "-----" and an empty path, which Load shows as "-----", skip saving. A
             ' preset ROM updates <name>.txt in the preset folder; any other path updates the
             ' slot's playlist.txt and SoundROM_Info.txt.
             If (ArrComboBox_path(demo_number).Text = PresetSoundRomName(demo_number)) Then

@@ -34,4 +34,17 @@ Public Class SaveTest
         Dim playlist = File.ReadAllLines(InFolder("tools\Preset\PreDemo3\Preset3.txt"), ShiftJis)
         Assert.Equal({"DIPSW_LANG,3", "ROM_ADRS,0x00300000", "PLAY_LIST_CH0,1,2,3", "PLAY_LIST_CH1,4,5", "VOLUME_CH0,0x7D", "VOLUME_CH1,0x13"}, playlist.Take(6))
     End Sub
+
+    <Fact>
+    Public Sub EmptySlotKeepsItsPlaylistAndTheOtherSlots()
+        File.WriteAllLines(InFolder("tools\Custom\Demo1\playlist.txt"), PlaylistLines, ShiftJis)
+        Dim other = InFolder("Demo1\old.bin")
+        SaveInConfig(2, other)
+        Main.Show()
+
+        Main.Button1_SavePath.PerformClick()
+
+        Assert.Equal(PlaylistLines, File.ReadAllLines(InFolder("tools\Custom\Demo1\playlist.txt"), ShiftJis))
+        Assert.Contains("Demo2: Address=0x00200000=" & other, File.ReadAllLines(InFolder("tools\config.ini")))
+    End Sub
 End Class
