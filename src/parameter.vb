@@ -192,7 +192,7 @@ Public Class parameter
         Dim repeat_value_local As String
         repeat_value_local = 1
         Dim i As Integer
-        For i = 0 To 8
+        For i = 0 To 7
             If repeat_description_in = repeat_description(i) Then
                 repeat_value_local = repeat_value(i)
             End If
@@ -207,7 +207,7 @@ Public Class parameter
         Dim repeat_description_local As String
         repeat_description_local = "  1 time"
         Dim i As Integer
-        For i = 0 To 8
+        For i = 0 To 7
             If repeat_value_in = repeat_value(i) Then
                 repeat_description_local = repeat_description(i)
             End If
