@@ -9,7 +9,7 @@ Partial Public Class SoundROMUpdateTool
     ''' settings path is compared with PresetSoundRomName(n) to decide where to read ROM details
     ''' from.
     ''' </summary>
-    Private Sub TextBox_path_demo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SoundROMUpdateTool_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Every per-slot array is indexed by demo number 0 to 6, so each list must keep the
         ' controls in slot order.
         ArrComboBox_path = {ComboBox0_path, ComboBox1_path, ComboBox2_path, ComboBox3_path, ComboBox4_path, ComboBox5_path, ComboBox6_path}
@@ -26,8 +26,6 @@ Partial Public Class SoundROMUpdateTool
         ' over exactly these 14 entries.
         ArrComboBox_Vol = {Combobox0_SelectVol_CH0, Combobox1_SelectVol_CH0, Combobox2_SelectVol_CH0, Combobox3_SelectVol_CH0, Combobox4_SelectVol_CH0, Combobox5_SelectVol_CH0, Combobox6_SelectVol_CH0,
                            Combobox0_SelectVol_CH1, Combobox1_SelectVol_CH1, Combobox2_SelectVol_CH1, Combobox3_SelectVol_CH1, Combobox4_SelectVol_CH1, Combobox5_SelectVol_CH1, Combobox6_SelectVol_CH1}
-
-        Dim myEncoding As System.Text.Encoding = System.Text.Encoding.GetEncoding("shift_jis")
 
         ''set Project_Description and Project_address######################################
         Project_Description(0) = "Demo0: Address=0x00000000="
@@ -80,13 +78,13 @@ Partial Public Class SoundROMUpdateTool
         playlist_ADRS(5) = "ROM_ADRS,0x00500000"
         playlist_ADRS(6) = "ROM_ADRS,0x00600000"
 
-        AddionalROMUpdate(0) = 0
-        AddionalROMUpdate(1) = 0
-        AddionalROMUpdate(2) = 0
-        AddionalROMUpdate(3) = 0
-        AddionalROMUpdate(4) = 0
-        AddionalROMUpdate(5) = 0
-        AddionalROMUpdate(6) = 0
+        AdditionalROMUpdate(0) = 0
+        AdditionalROMUpdate(1) = 0
+        AdditionalROMUpdate(2) = 0
+        AdditionalROMUpdate(3) = 0
+        AdditionalROMUpdate(4) = 0
+        AdditionalROMUpdate(5) = 0
+        AdditionalROMUpdate(6) = 0
 
         ' Relative paths resolve against the current working directory, not the executable's
         ' folder.

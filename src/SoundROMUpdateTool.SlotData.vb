@@ -43,7 +43,7 @@ Partial Public Class SoundROMUpdateTool
     Private SoundRomSize(7) As String
     Private Sentences(7) As String
     Private Phrases(7) As String
-    Public AddionalROMUpdate(7) As String
+    Public AdditionalROMUpdate(7) As String
 
     Public Sub New()
         InitializeComponent()
