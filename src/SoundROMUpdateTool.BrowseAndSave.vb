@@ -199,7 +199,6 @@ Partial Public Class SoundROMUpdateTool
         ArrTextBox_SoundROMSize(demo_number).Text = Format(Val(SoundROMSizeInfo), "#,###")
         ArrTextBox_Sentences(demo_number).Text = NumOfSentenceInfo
         ArrTextBox_Phrases(demo_number).Text = NumOfPhraseInfo
-        Exit Sub
 
     End Sub
 
@@ -340,19 +339,18 @@ Partial Public Class SoundROMUpdateTool
     ''' </summary>
     Function Get_ROMinfo(ByVal SoundROMPath As String) As Tuple(Of String, Long, Integer, Integer, Integer, Integer)
 
-        Dim set_path As String = SoundROMPath
-        Dim utcTime As DateTimeOffset
+        Dim localTime As DateTimeOffset
         ' Read SoundROM Info
-        Dim fs As New FileStream(set_path, FileMode.Open, FileAccess.Read)
+        Dim fs As New FileStream(SoundROMPath, FileMode.Open, FileAccess.Read)
         ' Images shorter than 32 bytes throw because an offset goes negative; the whole file is
         ' loaded into memory.
         Dim bs(fs.Length - 1) As Byte
         Dim FileSize = fs.Length
         fs.Read(bs, 0, bs.Length)
         ' A value of 0 is 1970/01/01 00:00:00 UTC, shown in local time.
-        utcTime = DateTimeOffset.FromUnixTimeSeconds(BitConverter.ToInt32(bs, bs.Length - 4)).ToLocalTime
+        localTime = DateTimeOffset.FromUnixTimeSeconds(BitConverter.ToInt32(bs, bs.Length - 4)).ToLocalTime
         ' Change Timestamp format
-        Dim TimeStampInfo = utcTime.ToString("yyyy/MM/dd HH:mm:ss")
+        Dim TimeStampInfo = localTime.ToString("yyyy/MM/dd HH:mm:ss")
         Dim SoundROMSizeInfo = BitConverter.ToInt32(bs, bs.Length - 8)
         Dim NumOfSentenceInfo = BitConverter.ToInt32(bs, bs.Length - 24)
         Dim NumOfPhraseInfo = BitConverter.ToInt32(bs, bs.Length - 32)
@@ -362,32 +360,32 @@ Partial Public Class SoundROMUpdateTool
     End Function
 
     '----- Set volume ------
-    Function Set_VOLUME_value2db(ByVal volume_description_in As String) As String
+    Function Set_VOLUME_value2db(ByVal volume_value_in As String) As String
         ' Unmatched values fall back to this text; with duplicate entries the last match wins.
         ' Indexes 0 to 29 must exist in both tables.
-        Dim volume_value_in = "- 6.0db"
+        Dim volume_db_out = "- 6.0db"
         Dim i As Integer
         For i = 0 To 29
-            If volume_description_in = volume_value(i) Then
-                volume_value_in = volume_db(i)
+            If volume_value_in = volume_value(i) Then
+                volume_db_out = volume_db(i)
             End If
         Next
 
-        Return volume_value_in
+        Return volume_db_out
     End Function
     '----- Set volume ------
-    Function Set_VOLUME_db2value(ByVal volume_value_in As String) As String
+    Function Set_VOLUME_db2value(ByVal volume_db_in As String) As String
         ' Unmatched dB text falls back to this value, so text typed into the box that is not in
         ' the table saves it.
-        Dim volume_db_in = "0x73"
+        Dim volume_value_out = "0x73"
         Dim i As Integer
         For i = 0 To 29
-            If volume_value_in = volume_db(i) Then
-                volume_db_in = volume_value(i)
+            If volume_db_in = volume_db(i) Then
+                volume_value_out = volume_value(i)
             End If
         Next
 
-        Return volume_db_in
+        Return volume_value_out
 
 
     End Function
