@@ -1,7 +1,5 @@
 Imports System.IO
-Imports System.IO.Ports
 Imports System.Diagnostics
-Imports System.Runtime.InteropServices
 Imports System.Text
 
 
@@ -31,16 +29,16 @@ Partial Public Class SoundROMUpdateTool
     ''' </summary>
     Public Sub WriteROM(Waddress As String, demo_number As String)
         
-        Dim ad_address As String = ""
+        Dim ChosenROM As String = ""
         Dim text As String = ""
         Dim configROM As String = ""
-        ad_address = ArrComboBox_path(demo_number).Text
-        ' The last config line starting with "Demo" plus the slot number wins. The saved path is
-        ' taken from character 26 onward, so a matching line shorter than 26 characters throws.
+        ChosenROM = ArrComboBox_path(demo_number).Text
+        ' The last config line starting with the slot's name wins. The saved path is taken from
+        ' after its Project_Description, so a matching line shorter than that throws.
         For Each TextLine As String In System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
-            If (TextLine.IndexOf("Demo" + demo_number) = 0) Then
+            If (TextLine.IndexOf(ProjectName(demo_number)) = 0) Then
 
-                configROM = TextLine.Substring(26)
+                configROM = TextLine.Substring(Project_Description(demo_number).Length)
 
             End If
         Next
@@ -62,24 +60,24 @@ Partial Public Class SoundROMUpdateTool
                         ' A missing playlist file is skipped without any message, so that slot
                         ' contributes no lines.
                         If (File.Exists(PresetDemoFolder(i) + "\" + PresetSoundRomName(i) + ".txt")) Then
-                            Dim objStreamWriter3 As StreamWriter = New StreamWriter(finalplaylist, True, System.Text.Encoding.GetEncoding("shift_jis"))
+                            Dim playlistWriter As StreamWriter = New StreamWriter(finalplaylist, True, System.Text.Encoding.GetEncoding("shift_jis"))
                             ' The source is read and written out in the shift_jis it is kept in.
                             For Each TextLine As String In System.IO.File.ReadAllLines(PresetDemoFolder(i) + "\" + PresetSoundRomName(i) + ".txt", System.Text.Encoding.GetEncoding("shift_jis"))
 
-                                objStreamWriter3.WriteLine(TextLine)
+                                playlistWriter.WriteLine(TextLine)
                             Next
 
-                            objStreamWriter3.Close()
+                            playlistWriter.Close()
                         End If
                     Else
                         If File.Exists(CustomFolderPath(i) + "\playlist.txt") Then
-                            Dim objStreamWriter3 As StreamWriter = New StreamWriter(finalplaylist, True, System.Text.Encoding.GetEncoding("shift_jis"))
+                            Dim playlistWriter As StreamWriter = New StreamWriter(finalplaylist, True, System.Text.Encoding.GetEncoding("shift_jis"))
                             For Each TextLine As String In System.IO.File.ReadAllLines(CustomFolderPath(i) + "\playlist.txt", System.Text.Encoding.GetEncoding("shift_jis"))
 
-                                objStreamWriter3.WriteLine(TextLine)
+                                playlistWriter.WriteLine(TextLine)
                             Next
 
-                            objStreamWriter3.Close()
+                            playlistWriter.Close()
                         End If
                     End If
                 End If
@@ -88,7 +86,7 @@ Partial Public Class SoundROMUpdateTool
         Next
 
         ' Only a slot whose on-screen selection matches its saved config entry is written.
-        If (ad_address = configROM) Then
+        If (ChosenROM = configROM) Then
 
             If (PresetSoundRomName(demo_number) = ArrComboBox_path(demo_number).Text) Then
 
@@ -188,7 +186,6 @@ Partial Public Class SoundROMUpdateTool
         Else
             MessageBox.Show(ProjectName(demo_number) + " is not set custom SoundROM.",
                             "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Exit Sub
         End If
     End Sub
 
@@ -214,17 +211,17 @@ Partial Public Class SoundROMUpdateTool
         GoTo_UpdateROM(6)
     End Sub
     Public Sub GoTo_UpdateROM(demo_number As String)
-        Dim ad_address As String = ArrComboBox_path(demo_number).Text
+        Dim ChosenROM As String = ArrComboBox_path(demo_number).Text
 
 
-        If File.Exists(ad_address) <> True Then
+        If File.Exists(ChosenROM) <> True Then
             MessageBox.Show("No " + ProjectName(demo_number) + " SoundROM.Error Code:E5001", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
         ' The playlist path is derived from the image path: ROMImage becomes PlayList and the
         ' extension becomes .txt. For example, "D:\bin\ROMImage\demo.bin" becomes
         ' "D:\bin\PlayList\demo.txt".
-        If File.Exists(Path.ChangeExtension(ad_address.Replace("ROMImage", "PlayList"), "txt")) <> True Then
+        If File.Exists(Path.ChangeExtension(ChosenROM.Replace("ROMImage", "PlayList"), "txt")) <> True Then
             MessageBox.Show("No " + ProjectName(demo_number) + " Playlist.Error Code:E5002", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
@@ -235,17 +232,15 @@ Partial Public Class SoundROMUpdateTool
         Additional_SoundROM_Update.demo_number_add = demo_number
 
         Dim configROM As String = ""
-        Dim ChosenROM As String
-        ChosenROM = ArrComboBox_path(demo_number).Text
 
-        Dim objStreamWriter5 As StreamWriter = New StreamWriter(tempfile, False, System.Text.Encoding.GetEncoding("shift_jis"))
+        Dim tempWriter As StreamWriter = New StreamWriter(tempfile, False, System.Text.Encoding.GetEncoding("shift_jis"))
 
         For Each TextLine As String In System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
-            If (TextLine.IndexOf("Demo" + demo_number) = 0) Then
-                configROM = TextLine.Substring(26)
+            If (TextLine.IndexOf(ProjectName(demo_number)) = 0) Then
+                configROM = TextLine.Substring(Project_Description(demo_number).Length)
             End If
         Next
-        objStreamWriter5.Close()
+        tempWriter.Close()
         If ChosenROM = configROM Then
 
             Additional_SoundROM_Update.ExistSoundROM_Path = ChosenROM
@@ -261,7 +256,7 @@ Partial Public Class SoundROMUpdateTool
         Me.Close()
     End Sub
 
-    Private Sub BacktoDefault_Click_1(sender As Object, e As EventArgs) Handles BacktoDefault.Click
+    Private Sub BacktoDefault_Click(sender As Object, e As EventArgs) Handles BacktoDefault.Click
         Dim Result As DialogResult
         Result = MessageBox.Show("Back to default seeting, OK to delete existing setting?", "Check", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
         If (Result = DialogResult.Yes) Then
@@ -277,8 +272,7 @@ Partial Public Class SoundROMUpdateTool
 
             My.Computer.FileSystem.CopyDirectory(".\tools_init", ".\tools", True)
 
-            Dim Mbox As MessageBoxOptions
-            Mbox = MessageBox.Show(Me, "Please close this tool, and start up again.")
+            MessageBox.Show(Me, "Please close this tool, and start up again.")
 
         ElseIf (Result = DialogResult.No) Then
 
@@ -315,28 +309,28 @@ Partial Public Class SoundROMUpdateTool
     ''' The save check comes first, so an unsaved change is reported even when the slot is also
     ''' empty.
     ''' </summary>
-    Public Function Set_ReadOut(demo_number As String, SoundROM_size As String, SoundROM_path As String)
-        Dim ad_address As String = ""
+    Public Sub Set_ReadOut(demo_number As String, SoundROM_size As String, SoundROM_path As String)
+        Dim ChosenROM As String = ""
         Dim configROM As String = ""
-        ad_address = ArrComboBox_path(demo_number).Text
+        ChosenROM = ArrComboBox_path(demo_number).Text
 
         For Each TextLine As String In System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
-            If (TextLine.IndexOf("Demo" + demo_number) = 0) Then
-                configROM = TextLine.Substring(26)
+            If (TextLine.IndexOf(ProjectName(demo_number)) = 0) Then
+                configROM = TextLine.Substring(Project_Description(demo_number).Length)
             End If
         Next
-        If (ad_address <> configROM) Then
+        If (ChosenROM <> configROM) Then
             MessageBox.Show("Please save before read/compare.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Exit Function
+            Exit Sub
         End If
 
         If (ArrComboBox_path(demo_number).Text = "") Then
             MessageBox.Show("Please write SoundROM at first.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Exit Function
+            Exit Sub
         End If
         If (ArrComboBox_path(demo_number).Text = "-----") Then
             MessageBox.Show("Please write SoundROM at first.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Exit Function
+            Exit Sub
         End If
 
         ReadOut.DemoNumber.Text = ProjectName(demo_number)
@@ -353,6 +347,6 @@ Partial Public Class SoundROMUpdateTool
         ReadOut.Data_check.BackColor = Color.White
 
         ReadOut.Show()
-    End Function
+    End Sub
 
 End Class
