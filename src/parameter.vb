@@ -22,7 +22,7 @@ Public Class parameter
     ''' path from it.
     ''' </summary>
     Public demo_number_para As String
-    Private Sub volume_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub parameter_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Immediately As String = "Immediately"
         Dim After_Current_Phrase As String = "After Current Phrase"
 
@@ -35,98 +35,90 @@ Public Class parameter
             .Items.Add(After_Current_Phrase)
         End With
 
-        Dim Immediately2 As String = "Immediately"
-        Dim After_Current_Phrase2 As String = "After Current Phrase"
-
         With Combobox_SelectPauseMode_CH0
-            .Items.Add(Immediately2)
-            .Items.Add(After_Current_Phrase2)
+            .Items.Add(Immediately)
+            .Items.Add(After_Current_Phrase)
         End With
         With Combobox_SelectPauseMode_CH1
-            .Items.Add(Immediately2)
-            .Items.Add(After_Current_Phrase2)
+            .Items.Add(Immediately)
+            .Items.Add(After_Current_Phrase)
         End With
-
-        Dim Immediately3 As String = "Immediately"
-        Dim After_Current_Phrase3 As String = "After Current Phrase"
 
         With Combobox_SelectMuteMode_CH0
-            .Items.Add(Immediately3)
-            .Items.Add(After_Current_Phrase3)
+            .Items.Add(Immediately)
+            .Items.Add(After_Current_Phrase)
         End With
         With Combobox_SelectMuteMode_CH1
-            .Items.Add(Immediately3)
-            .Items.Add(After_Current_Phrase3)
+            .Items.Add(Immediately)
+            .Items.Add(After_Current_Phrase)
         End With
 
-        ' VB names ignore case, so these are the fields declared above. Lookups compare the exact
-        ' text, leading spaces included.
-        Repeat_description(0) = "  1 time"
-        Repeat_description(1) = "  2 time"
-        Repeat_description(2) = "  3 time"
-        Repeat_description(3) = "  4 time"
-        Repeat_description(4) = "  5 time"
-        Repeat_description(5) = "  6 time"
-        Repeat_description(6) = "254 time"
-        Repeat_description(7) = "forever"
+        ' Lookups compare the exact text, leading spaces included.
+        repeat_description(0) = "  1 time"
+        repeat_description(1) = "  2 time"
+        repeat_description(2) = "  3 time"
+        repeat_description(3) = "  4 time"
+        repeat_description(4) = "  5 time"
+        repeat_description(5) = "  6 time"
+        repeat_description(6) = "254 time"
+        repeat_description(7) = "forever"
 
-        Repeat_value(0) = "1"
-        Repeat_value(1) = "2"
-        Repeat_value(2) = "3"
-        Repeat_value(3) = "4"
-        Repeat_value(4) = "5"
-        Repeat_value(5) = "6"
+        repeat_value(0) = "1"
+        repeat_value(1) = "2"
+        repeat_value(2) = "3"
+        repeat_value(3) = "4"
+        repeat_value(4) = "5"
+        repeat_value(5) = "6"
         ' Stored as hex text as it stands, so 254 times is saved as REPEAT_CH0,0xFE.
-        Repeat_value(6) = "0xFE"
-        Repeat_value(7) = "0xFF"
+        repeat_value(6) = "0xFE"
+        repeat_value(7) = "0xFF"
 
         Dim i As Integer
         For i = 0 To 7
-            Combobox_SelectRepeat_CH0.Items.Add(Repeat_description(i))
+            Combobox_SelectRepeat_CH0.Items.Add(repeat_description(i))
         Next i
 
         For i = 0 To 7
-            Combobox_SelectRepeat_CH1.Items.Add(Repeat_description(i))
+            Combobox_SelectRepeat_CH1.Items.Add(repeat_description(i))
         Next i
 
-        Speed_description(0) = " 75%(Slow)"
-        Speed_description(1) = " 80%"
-        Speed_description(2) = " 85%"
-        Speed_description(3) = " 90%"
-        Speed_description(4) = " 95%"
-        Speed_description(5) = "100%"
-        Speed_description(6) = "105%"
-        Speed_description(7) = "110%"
-        Speed_description(8) = "115%"
-        Speed_description(9) = "120%"
-        Speed_description(10) = "125%(Fast)"
+        speed_description(0) = " 75%(Slow)"
+        speed_description(1) = " 80%"
+        speed_description(2) = " 85%"
+        speed_description(3) = " 90%"
+        speed_description(4) = " 95%"
+        speed_description(5) = "100%"
+        speed_description(6) = "105%"
+        speed_description(7) = "110%"
+        speed_description(8) = "115%"
+        speed_description(9) = "120%"
+        speed_description(10) = "125%(Fast)"
 
-        Speed_value(0) = "75"
-        Speed_value(1) = "80"
-        Speed_value(2) = "85"
-        Speed_value(3) = "90"
-        Speed_value(4) = "95"
-        Speed_value(5) = "100"
-        Speed_value(6) = "105"
-        Speed_value(7) = "110"
-        Speed_value(8) = "115"
-        Speed_value(9) = "120"
-        Speed_value(10) = "125"
+        speed_value(0) = "75"
+        speed_value(1) = "80"
+        speed_value(2) = "85"
+        speed_value(3) = "90"
+        speed_value(4) = "95"
+        speed_value(5) = "100"
+        speed_value(6) = "105"
+        speed_value(7) = "110"
+        speed_value(8) = "115"
+        speed_value(9) = "120"
+        speed_value(10) = "125"
 
         For i = 0 To 10
-            Combobox_SelectSpeed_CH0.Items.Add(Speed_description(i))
+            Combobox_SelectSpeed_CH0.Items.Add(speed_description(i))
         Next i
 
         ' Only playlist.txt is checked for, but every .txt file under the folder, subfolders
         ' included, is then scanned. A key met later overrides the same key met earlier.
-        If File.Exists(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt") Then
+        If File.Exists(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt") Then
 
-            Dim dirs As String() = System.IO.Directory.GetFiles(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para), "*.txt", System.IO.SearchOption.AllDirectories)
+            Dim dirs As String() = System.IO.Directory.GetFiles(SoundROMUpdateTool.CustomFolderPath(demo_number_para), "*.txt", System.IO.SearchOption.AllDirectories)
             Dim file_path As String
             For Each file_path In dirs
-                Dim dest As String = file_path
                 Dim lines As String()
-                lines = File.ReadAllLines(dest)
+                lines = File.ReadAllLines(file_path)
                 For Each line As String In lines
 
                     ' Each Substring offset equals the key length plus its comma:
@@ -174,14 +166,14 @@ Public Class parameter
     End Function
 
     Public Function mode_description2value(mode As String) As String
-        Dim mode_description_local As String = ""
+        Dim mode_value_local As String = ""
         Select Case mode
             Case "Immediately"
-                mode_description_local = "0"
+                mode_value_local = "0"
             Case "After Current Phrase"
-                mode_description_local = "1"
+                mode_value_local = "1"
         End Select
-        mode_description2value = mode_description_local
+        mode_description2value = mode_value_local
     End Function
 
     ''' <summary>
@@ -247,15 +239,15 @@ Public Class parameter
     ''' Rewrites only the keys already present in playlist.txt and copies every other line
     ''' unchanged. A key missing from the file is not added.
     ''' </summary>
-    Private Sub Save_Vol_Click(sender As Object, e As EventArgs) Handles Button_SaveSetting.Click
-        If File.Exists(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt") Then
+    Private Sub Save_Setting_Click(sender As Object, e As EventArgs) Handles Button_SaveSetting.Click
+        If File.Exists(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt") Then
             Dim playlistW As StreamWriter
             Dim lines As String()
-            lines = File.ReadAllLines(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt", System.Text.Encoding.GetEncoding("shift_jis"))
+            lines = File.ReadAllLines(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt", System.Text.Encoding.GetEncoding("shift_jis"))
             ' The file is read, in the Shift_JIS it is kept in, before playlist1.txt is opened. The
             ' new content is written to playlist1.txt in Shift_JIS first, and then it replaces
             ' the original.
-            playlistW = New StreamWriter(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist1.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
+            playlistW = New StreamWriter(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist1.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
             For Each line As String In lines
                 If line.IndexOf("STOP_TYPE_CH0,") >= 0 Then
                     playlistW.WriteLine("STOP_TYPE_CH0," + mode_description2value(Combobox_SelectStopMode_CH0.Text))
@@ -283,9 +275,9 @@ Public Class parameter
             ' The original has to be deleted before File.Move, which fails when the target exists.
             ' The writer must be closed first so its buffered lines reach disk and the file is
             ' released before the move.
-            File.Delete(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt")
+            File.Delete(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt")
             playlistW.Close()
-            File.Move(SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist1.txt", SoundROM_Uodate_Tool_rev001.SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt")
+            File.Move(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist1.txt", SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt")
         End If
     End Sub
 
